@@ -440,7 +440,7 @@ Partial Class DDS
         'Label28
         '
         Me.Label28.AutoSize = True
-        Me.Label28.Location = New System.Drawing.Point(66, 394)
+        Me.Label28.Location = New System.Drawing.Point(66, 368)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(52, 13)
         Me.Label28.TabIndex = 144
@@ -449,7 +449,7 @@ Partial Class DDS
         'Label32
         '
         Me.Label32.AutoSize = True
-        Me.Label32.Location = New System.Drawing.Point(38, 368)
+        Me.Label32.Location = New System.Drawing.Point(38, 394)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(80, 13)
         Me.Label32.TabIndex = 143
