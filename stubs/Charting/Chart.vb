@@ -211,13 +211,32 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property Text As String = ""
     End Class
 
-    Public Class SeriesCollection
-        Inherits Collection(Of Series)
+    ' Repaints its chart when an item is added or the collection is cleared.
+    Public Class ChartElementCollection(Of T)
+        Inherits Collection(Of T)
 
-        Private ReadOnly owner As Chart
+        Protected ReadOnly owner As Chart
 
         Friend Sub New(owner As Chart)
             Me.owner = owner
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            owner.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            owner.Invalidate()
+        End Sub
+    End Class
+
+    Public Class SeriesCollection
+        Inherits ChartElementCollection(Of Series)
+
+        Friend Sub New(owner As Chart)
+            MyBase.New(owner)
         End Sub
 
         Public Overloads Function Add(name As String) As Series
@@ -231,11 +250,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Return Me.First(Function(s) s.Name = name)
             End Get
         End Property
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            owner.Invalidate()
-        End Sub
     End Class
 
     Public Class Series
@@ -250,17 +264,14 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class DataPointCollection
-        Inherits Collection(Of DataPoint)
-
-        Private ReadOnly owner As Chart
+        Inherits ChartElementCollection(Of DataPoint)
 
         Friend Sub New(owner As Chart)
-            Me.owner = owner
+            MyBase.New(owner)
         End Sub
 
         Public Sub AddXY(xValue As Double, yValue As Double)
             Add(New DataPoint With {.XValue = xValue, .YValues = {yValue}})
-            owner.Invalidate()
         End Sub
     End Class
 
