@@ -232,17 +232,17 @@ Public Class DDS
                     ' Es = 21000 kN/cm²; with fyk = 50 and ɣs = 1.15 yield is 43.5 kN/cm², about
                     ' 0.00207 strain.
                     Dim σs As Double = 21000 * Ɛs 'encruamento
-                    ' Cells are not reduced by bar area, so compressed bars give back the 0.85·fcd
-                    ' already counted as concrete there.
-                    If y > 0 Then
-                        σs -= 0.85 * fcd
-                    End If
                     If σs > ksσ Then
                         σs = ksσ
 
                     ElseIf σs < -ksσ Then
                         σs = -ksσ
 
+                    End If
+                    ' Cells are not reduced by bar area, so compressed bars give back the 0.85·fcd
+                    ' already counted as concrete there.
+                    If y > 0 Then
+                        σs -= 0.85 * fcd
                     End If
                     Dim Ds As Double = σs * As1 'discretização
 
