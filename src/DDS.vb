@@ -176,12 +176,15 @@ Public Class DDS
                 ' CÁLCULOS DOS CONCRETOS
                 Dim ɛ1 As Double
                 ' 0.259 is 3.5 / (3.5 + 10): below it the reference bar is at 10‰ (pivot A), above
-                ' it the extreme concrete fibre is at 3.5‰ (pivot B). ɛ1 is strain per cm of
-                ' distance from the neutral line.
+                ' it the extreme concrete fibre is at 3.5‰ (pivot B), and past 1.1 the fibre at 3/7
+                ' of the depth h is at 2‰ (pivot C). ɛ1 is strain per cm of distance from the
+                ' neutral line.
                 If ksi <= 0.259 Then  'Pivô A
                     ɛ1 = 0.01 / Y_nn
                 ElseIf ksi > 0.259 And ksi <= 1.1 Then 'Pivô B
                     ɛ1 = 0.0035 / XII
+                Else 'Pivô C
+                    ɛ1 = ec2 / (XII - 3 / 7 * (hy_seção * Cos(alfa) + bx_seção * Sin(alfa)))
                 End If
                 Dim DNc As Double = 0, DMxc As Double = 0, DMyc As Double = 0
 
