@@ -2,9 +2,12 @@
 ' ábaco read from Chart1. Expected moments come from a hand calculation with the rectangular
 ' stress block: for 10 x 20 cm, 8 bars of 8 mm at 2 cm cover, fcd = 1.79 and fyd = 43.5 kN/cm²,
 ' Nsd = 100 kN gives x ≈ 9 cm and Mxrd ≈ 17 kN·m about x; about y (depth 10 cm) x ≈ 4.6 cm and
-' Myrd ≈ 7.3 kN·m; with Nsd = 0 about x, x ≈ 4.5 cm and Mxrd ≈ 14 kN·m.
+' Myrd ≈ 7.3 kN·m; with Nsd = 0 about x, x ≈ 4.5 cm and Mxrd ≈ 14 kN·m. Nsd = 400 kN needs pivot
+' C (2‰ at 3/7 h, parabola-rectangle, compressed bars at fyd less 0.85·fcd): integrating over the
+' depth gives x ≈ 24.9 cm and Mxrd 5.0 to 5.3 kN·m for Nrd within 0.5% of Nsd.
 Imports System.Globalization
 Imports System.Threading
+Imports System.Windows.Forms
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Public Class DDSTests
@@ -41,7 +44,14 @@ Public Class DDSTests
                       form.CBox_concreto.Text, form.CBox_aco.Text, form.Txt_gama_s.Text, form.Txt_gama_c.Text,
                       form.CBox_nbarver.Text, form.CBox_nbarhor.Text, form.Txt_Nsd.Text, form.Txt_Mxd.Text,
                       form.Txt_Myd.Text, form.CBox_varang.Text})
+        Assert.Contains("ɣs", LabelBeside(form.Txt_gama_s).Text)
+        Assert.Contains("ɣc", LabelBeside(form.Txt_gama_c).Text)
     End Sub
+
+    Private Function LabelBeside(box As Control) As Label
+        Return form.Controls.OfType(Of Label)().Single(
+            Function(l) l.Left < box.Left AndAlso Math.Abs(l.Top + l.Height / 2 - (box.Top + box.Height / 2)) < box.Height / 2)
+    End Function
 
     <Fact>
     Public Sub Gerar_abaco_draws_the_mirrored_curve_and_the_design_point()
@@ -73,6 +83,11 @@ Public Class DDSTests
         Dim first As DataPointCollection = Press(nsd:="0")("Series1").Points
         Assert.InRange(first(0).XValue, 12.5, 15.5)
         Assert.True(first.All(Function(p) Not Double.IsNaN(p.XValue) AndAlso Not Double.IsNaN(p.YValues(0))))
+    End Sub
+
+    <Fact>
+    Public Sub High_Nsd_takes_pivot_C_with_yielded_bars_net_of_concrete()
+        Assert.InRange(Press(nsd:="400")("Series1").Points(0).XValue, 4.8, 5.4)
     End Sub
 
     <Fact>
