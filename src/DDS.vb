@@ -36,15 +36,15 @@ Public Class DDS
         ' Custom palette colours go by series index, so the ninth series, the design point, is
         ' red.
         Me.Chart1.Series.Clear()
-        Me.Chart1.Series.Add(("Series1"))
-        Me.Chart1.Series.Add(("Series2"))
-        Me.Chart1.Series.Add(("Series3"))
-        Me.Chart1.Series.Add(("Series4"))
-        Me.Chart1.Series.Add(("Series5"))
-        Me.Chart1.Series.Add(("Series6"))
-        Me.Chart1.Series.Add(("Series7"))
-        Me.Chart1.Series.Add(("Series8"))
-        Me.Chart1.Series.Add(("Series9"))
+        Me.Chart1.Series.Add("Series1")
+        Me.Chart1.Series.Add("Series2")
+        Me.Chart1.Series.Add("Series3")
+        Me.Chart1.Series.Add("Series4")
+        Me.Chart1.Series.Add("Series5")
+        Me.Chart1.Series.Add("Series6")
+        Me.Chart1.Series.Add("Series7")
+        Me.Chart1.Series.Add("Series8")
+        Me.Chart1.Series.Add("Series9")
 
         'CÁLCULOS==================================================================================
 
