@@ -142,7 +142,7 @@ Public Class DDS
         'CALCULO DO Mxrd e Myrd ====================================================================
         ' Varredura - passos de alfa de 0 a 90 graus
         'colocar os valores do Mxrd e Myrd em arrays 
-        Dim MX(System.Convert.ToInt16(90 / varang + 1), 0), MY(System.Convert.ToInt16(90 / varang + 1), 0) As Object
+        Dim MX(System.Convert.ToInt16(90 / varang + 1), 0), MY(System.Convert.ToInt16(90 / varang + 1), 0) As Double
         Dim os As Integer = 0
 
         Dim alfa, tgα, Y_ref As Double
@@ -264,7 +264,7 @@ Public Class DDS
 
                     End If
                 Next
-                Dim Nrd As Object = DNc + Nst + Nsc
+                Dim Nrd As Double = DNc + Nst + Nsc
                 ΔN = (Nrd - Nsd) / Nsd
 
 
