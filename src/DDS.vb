@@ -103,22 +103,20 @@ Public Class DDS
 
         Dim xy(ponto_X, 0), yx(ponto_X, 0) As Double
 
-        Dim y1 As Double, x1 As Double
+        Dim x1 As Double, y1 As Double
         Dim p As Integer = 0
         For i As Integer = 1 To NdivsY
             For j As Integer = 1 To NdivsX
 
-                y1 = ys / 2 + ys * (j - 1)
-                x1 = yh / 2 + yh * (i - 1)
-                xy(p, 0) = y1
-                yx(p, 0) = x1
+                x1 = ys / 2 + ys * (j - 1)
+                y1 = yh / 2 + yh * (i - 1)
+                xy(p, 0) = x1
+                yx(p, 0) = y1
                 p += 1
             Next
 
         Next
-        ' ycab takes horizontal and xcab vertical positions, the same swap as xy and yx, which the
-        ' force loop relies on.
-        Dim ycab(nbarra, 0), xcab(nbarra, 0) As Double
+        Dim xcab(nbarra, 0), ycab(nbarra, 0) As Double
         Dim ycabi As Double, xcabi As Double
         ' Bar centres lie at c from each face; hy = 20, c = 2, nbarx = 3 gives rows at 2, 10 and
         ' 18 cm. Needs at least 2 bars per side.
@@ -131,8 +129,8 @@ Public Class DDS
                 ycabi = c + yvao * (i - 1)
 
                 If i = 1 Or J = 1 Or i = nbarx Or J = nbary Then
-                    ycab(pp, 0) = xcabi
-                    xcab(pp, 0) = ycabi
+                    xcab(pp, 0) = xcabi
+                    ycab(pp, 0) = ycabi
                     pp = pp + 1
                 End If
             Next
@@ -227,9 +225,9 @@ Public Class DDS
                 For pp = 0 To nbarra - 1
 
 
-                    Dim y As Double = (xcab(pp, 0) - (x1z + tgα * ycab(pp, 0))) * Cos(alfa)
-                    Dim Δy As Double = xcab(pp, 0) - hy_seção / 2
-                    Dim Δx As Double = ycab(pp, 0) - bx_seção / 2
+                    Dim y As Double = (ycab(pp, 0) - (x1z + tgα * xcab(pp, 0))) * Cos(alfa)
+                    Dim Δy As Double = ycab(pp, 0) - hy_seção / 2
+                    Dim Δx As Double = xcab(pp, 0) - bx_seção / 2
 
                     Dim Ɛs As Double = y * ɛ1
                     ' Es = 21000 kN/cm²; with fyk = 50 and ɣs = 1.15 yield is 43.5 kN/cm², about
